@@ -1,0 +1,63 @@
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' VB bounds are inclusive, so this holds 15 segments (0 through 14), while the turn arrays
+    ''' below hold 16 entries (0 through 15).
+    ''' </summary>
+    Public PlayerSnake(0 To 14) As PictureBox
+    Public TagChangeLocation(0 To 15) As Point
+    Public Checks(0 To 15) As Integer
+    Public turning(0 To 15) As Boolean
+    ''' <summary>
+    ''' Each of the sixteen tag strings starts empty rather than Nothing.
+    ''' </summary>
+    Public firstTag As String = ""
+    Public scondTag As String = ""
+    Public thirdTag As String = ""
+    Public fourthTag As String = ""
+    Public fifthTag As String = ""
+    Public sixthTag As String = ""
+    Public seventhTag As String = ""
+    Public eighthTag As String = ""
+    Public ninthTag As String = ""
+    Public tenthTag As String = ""
+    Public eleventhTag As String = ""
+    Public twelvethTag As String = ""
+    Public thirteenthTag As String = ""
+    Public fourteenthTag As String = ""
+    Public fifteenthTag As String = ""
+    Public sixteenthTag As String = ""
+    Public boxDirection As Integer = 1
+    Public boxDirection2 As Integer = 1
+    Public boxDirection3 As Integer = 1
+    Public boxDirection4 As Integer = 1
+    Public chk1Reached As Boolean = False
+    Public chk2Reached As Boolean = False
+    Public goal1Reached As Boolean = False
+    Public goal2Reached As Boolean = False
+    Public goal3Reached As Boolean = False
+    Public goal4Reached As Boolean = False
+    Public goal5Reached As Boolean = False
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            ' components has no initializer, so it may still be Nothing here.
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            ' Sits in Finally so the base Dispose still runs if disposing the components throws.
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+End Class
