@@ -175,6 +175,27 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' A segment that stands on a recorded turn takes that turn's heading; once all 14 segments have
+    ''' passed it, the slot is freed for Turn. Then the segment moves one step.
+    ''' </summary>
+    Public Sub CheckForTurn(ByVal pb As PictureBox)
+        Dim tags() As String = {firstTag, scondTag, thirdTag, fourthTag, fifthTag, sixthTag, seventhTag, eighthTag, _
+                                ninthTag, tenthTag, eleventhTag, twelvethTag, thirteenthTag, fourteenthTag, fifteenthTag, sixteenthTag}
+        For i As Integer = 0 To 15
+            If turning(i) And TagChangeLocation(i) = pb.Location Then
+                pb.Tag = tags(i)
+                Checks(i) += 1
+                If Checks(i) = 14 Then
+                    TagChangeLocation(i) = New Point(0, 0)
+                    turning(i) = False
+                    Checks(i) = 0
+                End If
+            End If
+        Next
+        MovePlayerSnake(pb)
+    End Sub
+
+    ''' <summary>
     ''' A segment moves 7 pixels per call in the direction of its Tag. Any other Tag value leaves it
     ''' in place.
     ''' </summary>

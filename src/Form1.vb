@@ -39,12 +39,44 @@ Partial Public Class Form1
     Public goal3Reached As Boolean = False
     Public goal4Reached As Boolean = False
     Public goal5Reached As Boolean = False
+    Private startLocation As Point
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
     Public Sub New()
         InitializeComponent()
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        PlayerSnake = New PictureBox() {FrontBox, Box1, Box2, Box3, Box4, Box5, Box6, Box7, Box8, Box9, Box10, Box11, Box12, Box13, Box14}
+        startLocation = FrontBox.Location
+        Timer1.Enabled = True
+        Timer2.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Puts the snake back, heading right, on the last checkpoint reached (else where it started),
+    ''' forgets the recorded turns and starts both timers again.
+    ''' </summary>
+    Public Sub Restart()
+        Dim start As Point = startLocation
+        If chk2Reached Then
+            start = Label7.Location
+        ElseIf chk1Reached Then
+            start = Label6.Location
+        End If
+        For i As Integer = 0 To 14
+            PlayerSnake(i).Location = New Point(start.X - 7 * i, start.Y)
+            PlayerSnake(i).Tag = "R"
+        Next
+        For i As Integer = 0 To 15
+            TagChangeLocation(i) = New Point(0, 0)
+            turning(i) = False
+            Checks(i) = 0
+        Next
+        Timer1.Enabled = True
+        Timer2.Enabled = True
     End Sub
 
     'Form overrides dispose to clean up the component list.
