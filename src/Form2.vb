@@ -1,10 +1,7 @@
 Public Class Form2
 
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Label1 is overwritten only when chk2Reached is false.
-        If Not Form1.chk2Reached Then
-            Label1.Text = "You lost!"
-        End If
+        Label1.Text = "You lost!"
     End Sub
 
     ''' <summary>
