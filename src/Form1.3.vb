@@ -76,7 +76,8 @@ Partial Public Class Form1
             End If
         Next
         For Each Object1 In Me.Controls
-            If (Box2.Bounds.IntersectsWith(Object1.Bounds) Or _
+            If (Box1.Bounds.IntersectsWith(Object1.Bounds) Or _
+               Box2.Bounds.IntersectsWith(Object1.Bounds) Or _
                Box3.Bounds.IntersectsWith(Object1.Bounds) Or _
                Box4.Bounds.IntersectsWith(Object1.Bounds) Or _
                Box5.Bounds.IntersectsWith(Object1.Bounds) Or _
@@ -91,7 +92,7 @@ Partial Public Class Form1
                Box14.Bounds.IntersectsWith(Object1.Bounds)) AndAlso TypeOf Object1 Is PictureBox Then
                 ' Segments overlapping each other are expected and ignored. Any other PictureBox
                 ' touching a segment ends the game.
-                If Object1.Name <> "Box2" And Object1.Name <> "Box3" And Object1.Name <> "Box4" And Object1.Name <> "Box5" And Object1.Name <> "Box6" And Object1.Name <> "Box7" And Object1.Name <> "Box8" And Object1.Name <> "Box9" And Object1.Name <> "Box10" And Object1.Name <> "Box11" And Object1.Name <> "Box12" And Object1.Name <> "Box13" And Object1.Name <> "Box14" Then
+                If Object1.Name <> "Box1" And Object1.Name <> "Box2" And Object1.Name <> "Box3" And Object1.Name <> "Box4" And Object1.Name <> "Box5" And Object1.Name <> "Box6" And Object1.Name <> "Box7" And Object1.Name <> "Box8" And Object1.Name <> "Box9" And Object1.Name <> "Box10" And Object1.Name <> "Box11" And Object1.Name <> "Box12" And Object1.Name <> "Box13" And Object1.Name <> "Box14" Then
                     Timer1.Enabled = False
                     Timer2.Enabled = False
                     Form2.Show()

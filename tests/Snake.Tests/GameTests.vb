@@ -82,13 +82,20 @@ Public Class GameTests
     End Sub
 
     <Fact>
-    Public Sub RunningIntoAWallStopsTheGameAndShowsYouLost()
+    Public Sub RunningIntoAWallOrADodgeBoxStopsTheGameAndShowsYouLost()
         TickUntilStopped()
         Assert.True(Game.FrontBox.Bounds.IntersectsWith(Game.PictureBox35.Bounds))
         Assert.False(Game.Timer1.Enabled)
         Assert.False(Game.Timer2.Enabled)
         Assert.True(Global.Snake.My.Forms.Form2.Visible)
         Assert.Equal("You lost!", Global.Snake.My.Forms.Form2.Label1.Text)
+        ' After the next tick Box1 stands on the corner at (112, 35), and the dodge box touches it alone.
+        Game.Restart()
+        Press(Keys.Down)
+        Game.DodgeBox.Location = New Point(115, 26)
+        Tick()
+        Assert.True(Game.DodgeBox.Bounds.IntersectsWith(Game.Box1.Bounds))
+        Assert.False(Game.Timer1.Enabled)
     End Sub
 
     <Fact>
