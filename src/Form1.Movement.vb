@@ -114,7 +114,7 @@ Partial Public Class Form1
         ElseIf TagChangeLocation(0) <> p And TagChangeLocation(1) = New Point(0, 0) Then
             TagChangeLocation(1) = PlayerSnake(0).Location
             turning(1) = True
-            scondTag = PlayerSnake(0).Tag
+            secondTag = PlayerSnake(0).Tag
         ElseIf TagChangeLocation(1) <> New Point(0, 0) And TagChangeLocation(2) = p Then
             TagChangeLocation(2) = PlayerSnake(0).Location
             turning(2) = True
@@ -154,7 +154,7 @@ Partial Public Class Form1
         ElseIf TagChangeLocation(10) <> New Point(0, 0) And TagChangeLocation(11) = p Then
             TagChangeLocation(11) = PlayerSnake(0).Location
             turning(11) = True
-            twelvethTag = PlayerSnake(0).Tag
+            twelfthTag = PlayerSnake(0).Tag
         ElseIf TagChangeLocation(11) <> New Point(0, 0) And TagChangeLocation(12) = p Then
             TagChangeLocation(12) = PlayerSnake(0).Location
             turning(12) = True
@@ -179,8 +179,8 @@ Partial Public Class Form1
     ''' passed it, the slot is freed for Turn. Then the segment moves one step.
     ''' </summary>
     Public Sub CheckForTurn(ByVal pb As PictureBox)
-        Dim tags() As String = {firstTag, scondTag, thirdTag, fourthTag, fifthTag, sixthTag, seventhTag, eighthTag, _
-                                ninthTag, tenthTag, eleventhTag, twelvethTag, thirteenthTag, fourteenthTag, fifteenthTag, sixteenthTag}
+        Dim tags() As String = {firstTag, secondTag, thirdTag, fourthTag, fifthTag, sixthTag, seventhTag, eighthTag, _
+                                ninthTag, tenthTag, eleventhTag, twelfthTag, thirteenthTag, fourteenthTag, fifteenthTag, sixteenthTag}
         For i As Integer = 0 To 15
             If turning(i) And TagChangeLocation(i) = pb.Location Then
                 pb.Tag = tags(i)

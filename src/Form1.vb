@@ -13,7 +13,7 @@ Partial Public Class Form1
     ''' Each of the sixteen tag strings starts empty rather than Nothing.
     ''' </summary>
     Public firstTag As String = ""
-    Public scondTag As String = ""
+    Public secondTag As String = ""
     Public thirdTag As String = ""
     Public fourthTag As String = ""
     Public fifthTag As String = ""
@@ -23,7 +23,7 @@ Partial Public Class Form1
     Public ninthTag As String = ""
     Public tenthTag As String = ""
     Public eleventhTag As String = ""
-    Public twelvethTag As String = ""
+    Public twelfthTag As String = ""
     Public thirteenthTag As String = ""
     Public fourteenthTag As String = ""
     Public fifteenthTag As String = ""
